@@ -1,0 +1,66 @@
+Imports System.Xml.Serialization
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC")>  _
+Partial Public Class tipo_riesgodecesos
+    
+    ''' <summary>
+    ''' Persona is tipo_personafisica here, not the wider tipo_persona used by other risks, so
+    ''' only that type fits this element. It is declared first, so it is written before
+    ''' IdAplicacion.
+    ''' </summary>
+    Private personaField As tipo_personafisica
+    
+    Private idAplicacionField As String
+    
+    Private idEmpleadoField As String
+    
+    ''' <summary>
+    ''' Modalidad is plain text, and no value list is checked here.
+    ''' </summary>
+    Private modalidadField As String
+    
+    '''<remarks/>
+    Public Property Persona() As tipo_personafisica
+        Get
+            Return Me.personaField
+        End Get
+        Set
+            Me.personaField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property IdAplicacion() As String
+        Get
+            Return Me.idAplicacionField
+        End Get
+        Set
+            Me.idAplicacionField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property IdEmpleado() As String
+        Get
+            Return Me.idEmpleadoField
+        End Get
+        Set
+            Me.idEmpleadoField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property Modalidad() As String
+        Get
+            Return Me.modalidadField
+        End Get
+        Set
+            Me.modalidadField = value
+        End Set
+    End Property
+End Class
