@@ -3,6 +3,64 @@ Option Explicit On
 
 Imports System.Xml.Serialization
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.6.81.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC"),  _
+ System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.tirea.es/EIAC/ProcesosEIAC", IsNullable:=False)>  _
+Public Class ProcesosEIAC
+    
+    Private versionField As claves_version
+    
+    Private loteField As tipo_lote
+    
+    Private procesoField As tipo_proceso
+    
+    Private objetosField As ProcesosEIACObjetos
+    
+    '''<remarks/>
+    Public Property Version() As claves_version
+        Get
+            Return Me.versionField
+        End Get
+        Set
+            Me.versionField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property Lote() As tipo_lote
+        Get
+            Return Me.loteField
+        End Get
+        Set
+            Me.loteField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property Proceso() As tipo_proceso
+        Get
+            Return Me.procesoField
+        End Get
+        Set
+            Me.procesoField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property Objetos() As ProcesosEIACObjetos
+        Get
+            Return Me.objetosField
+        End Get
+        Set
+            Me.objetosField = value
+        End Set
+    End Property
+End Class
+
 ''' <summary>
 ''' The XmlType namespace puts every element of this type in the ProcesosEIAC namespace.
 ''' Documents using another namespace will not bind to these properties. The element names are
