@@ -392,12 +392,12 @@ Public Class tipo_reciborelacionado
     ''' Both members are always written when an instance is serialized, unless IdRecibo is
     ''' Nothing, in which case its element is omitted.
     ''' </summary>
-    Private idReciboField As tipo_datosrecibo
+    Private idReciboField As String
     
     Private causaRelacionField As claves_causarelacion
     
     '''<remarks/>
-    Public Property IdRecibo() As tipo_datosrecibo
+    Public Property IdRecibo() As String
         Get
             Return Me.idReciboField
         End Get

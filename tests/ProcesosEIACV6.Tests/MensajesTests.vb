@@ -131,7 +131,9 @@ Public Class MensajesTests
                                 <DetalleProceso><CodigoProceso>311</CodigoProceso><Transaccion>OR</Transaccion></DetalleProceso>
                             </DetalleProcesos></Proceso>
                             <Objetos>
-                                <Recibo><DatosRecibo><IdRecibo>R-9</IdRecibo></DatosRecibo></Recibo>
+                                <Recibo><DatosRecibo><IdRecibo>R-9</IdRecibo><RecibosRelacionados><ReciboRelacionado>
+                                    <IdRecibo>R-8</IdRecibo><CausaRelacion>SE</CausaRelacion>
+                                </ReciboRelacionado></RecibosRelacionados></DatosRecibo></Recibo>
                                 <Siniestro><DatosSiniestro><IdSiniestroEntidad>S-5</IdSiniestroEntidad></DatosSiniestro></Siniestro>
                             </Objetos>
                         </ProcesosEIAC>
@@ -145,6 +147,9 @@ Public Class MensajesTests
         Assert.Equal({claves_codigoproceso.Item211, claves_codigoproceso.Item311}, detalles.Select(Function(d) d.CodigoProceso))
         Assert.Equal(claves_transaccion.OR, detalles(1).Transaccion)
         Assert.Equal("R-9", CType(leido.Objetos.Items(0), tipo_recibo).DatosRecibo.IdRecibo)
+        Dim relacionado = CType(leido.Objetos.Items(0), tipo_recibo).DatosRecibo.RecibosRelacionados.Single()
+        Assert.Equal("R-8", relacionado.IdRecibo)
+        Assert.Equal(claves_causarelacion.SE, relacionado.CausaRelacion)
         Assert.Equal("S-5", CType(leido.Objetos.Items(1), tipo_siniestro).DatosSiniestro.IdSiniestroEntidad)
 
         Dim escrito = XDocument.Parse(Escribir(leido)).Root
